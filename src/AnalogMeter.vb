@@ -260,6 +260,41 @@ Partial Public Class AnalogMeter
 
   End Sub
 
+  Public Sub New()
+    ' Starting values as the DefaultValue attributes of the properties give them.
+    m_ScaleText = "Vac"
+    m_ScaleFont = Me.Font
+    m_ScaleTextColor = Color.Black
+    m_PointerColor = Color.Black
+    mScaleLinear = True
+    m_BackgroundChanged = True
+  End Sub
+
+  ''' <summary>
+  ''' Draws a radial line at the angle of value, from the rim inward by length but not closer to
+  ''' the centre than gap times the radius; with label, the value is written inside the line.
+  ''' </summary>
+  Private Sub DrawLine(value As Single, g As Graphics, length As Single, pen As Pen, label As Boolean, gap As Single)
+
+    angle1 = ValueToAngle(value) * Krad
+    Dim cx As Single = m_framePadding.Left + m_internalPadding.Left + p1x
+    Dim cy As Single = m_framePadding.Top + m_internalPadding.Top + p1y
+    Dim radius As Single = Math.Min(p1x, p1y)
+    Dim inner As Single = Math.Max(radius - length, radius * gap)
+    Dim dx As Single = -CSng(Math.Cos(angle1))
+    Dim dy As Single = -CSng(Math.Sin(angle1))
+
+    g.DrawLine(pen, cx + dx * inner, cy + dy * inner, cx + dx * radius, cy + dy * radius)
+
+    If label Then
+      Dim s As String = value.ToString()
+      Dim f As SizeF = g.MeasureString(s, Scaled_Font)
+      Dim rText As Single = inner - f.Height * 0.7F
+      g.DrawString(s, Scaled_Font, New SolidBrush(m_ScaleTextColor), cx + dx * rText - f.Width / 2.0F, cy + dy * rText - f.Height / 2.0F)
+    End If
+
+  End Sub
+
   Private Function ValueToAngle(value As Single) As Single
 
     If (mScaleLinear = True) Then

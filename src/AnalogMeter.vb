@@ -287,7 +287,7 @@ Partial Public Class AnalogMeter
     g.DrawLine(pen, cx + dx * inner, cy + dy * inner, cx + dx * radius, cy + dy * radius)
 
     If label Then
-      Dim s As String = value.ToString()
+      Dim s As String = value.ToString("G3")
       Dim f As SizeF = g.MeasureString(s, Scaled_Font)
       Dim rText As Single = inner - f.Height * 0.7F
       g.DrawString(s, Scaled_Font, New SolidBrush(m_ScaleTextColor), cx + dx * rText - f.Width / 2.0F, cy + dy * rText - f.Height / 2.0F)

@@ -11,6 +11,14 @@ Public Class Form1
     Private TotalCounts As Double
     Private TotalSeconds As Integer
 
+    ' The plot: the seconds that its next pixel column covers.
+    Private PlotSum As Double
+    Private PlotMin As Double
+    Private PlotMax As Double
+    Private PlotSeconds As Integer
+    Private PlotPixelsDue As Double
+    Private PlotLastY As Integer = -1
+
     ' The values of the last second.
     Friend CPS As Double
     Friend CPM As Double
@@ -62,6 +70,9 @@ Public Class Form1
         End If
         If Not ToolStripButton_Run.Checked Then Return
         CountsThisSecond += pulses
+        If pulses > 0 AndAlso cmb_SensorType.Text <> "IonChamber" Then
+            PlayTone(txt_ClickFrequency.NumericValue * 100, 5, txt_ClickVolume.NumericValue)
+        End If
     End Sub
 
     ' Closes the second and shows the values of the FIR span (FIR seconds 0: the whole measure).
@@ -103,6 +114,57 @@ Public Class Form1
         Else
             WriteSlot(txt_SlotOut.NumericValueInteger, CSng(Math.Max(0, Math.Min(1000, 1000 * (Math.Log10(uSh) + 2) / 5))))
         End If
+
+        Plot_AddSecond(uSh)
+        Form2.AnalogMeter1.Value = CSng(uSh)
+        If uSh >= txt_AlarmLevel.NumericValue Then
+            PlayTone(txt_AlarmFrequency.NumericValue * 100, 200, txt_AlarmVolume.NumericValue)
+        End If
+    End Sub
+
+    ' The plot scrolls left by Scroll speed pixels a minute. Each new pixel column shows the mean
+    ' uS/h of the seconds it covers as a line and, with candlesticks, their min..max as a bar;
+    ' the full height is 1 uS/h / Plot scale.
+    Private Sub Plot_AddSecond(ByVal value As Double)
+        If PlotSeconds = 0 Then
+            PlotMin = value
+            PlotMax = value
+        End If
+        PlotSum += value
+        PlotMin = Math.Min(PlotMin, value)
+        PlotMax = Math.Max(PlotMax, value)
+        PlotSeconds += 1
+        PlotPixelsDue += txt_ScrollSpeed.NumericValue / 60
+        Dim n As Integer = CInt(Math.Floor(PlotPixelsDue))
+        Dim w As Integer = pbox_ScrollingScope.ClientSize.Width
+        Dim h As Integer = pbox_ScrollingScope.ClientSize.Height
+        If n < 1 Or w < 1 Or h < 1 Then Return
+
+        Dim bmp As New Bitmap(w, h)
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.Clear(pbox_ScrollingScope.BackColor)
+            If pbox_ScrollingScope.Image IsNot Nothing Then g.DrawImageUnscaled(pbox_ScrollingScope.Image, -n, 0)
+            Dim y As Integer = PlotY(PlotSum / PlotSeconds, h)
+            For x As Integer = w - n To w - 1
+                If btn_ShowCandlesticks.Checked Then g.DrawLine(Pens.Orange, x, PlotY(PlotMin, h), x, PlotY(PlotMax, h))
+                g.DrawLine(Pens.Navy, x - 1, If(PlotLastY < 0, y, PlotLastY), x, y)
+                PlotLastY = y
+            Next
+        End Using
+        Dim old As Image = pbox_ScrollingScope.Image
+        pbox_ScrollingScope.Image = bmp
+        If old IsNot Nothing Then old.Dispose()
+        PlotPixelsDue -= n
+        PlotSeconds = 0
+        PlotSum = 0
+    End Sub
+
+    Private Function PlotY(ByVal value As Double, ByVal h As Integer) As Integer
+        Return CInt(Math.Max(0, Math.Min(h - 1, (h - 1) * (1 - value * txt_PlotScale.NumericValue))))
+    End Function
+
+    Private Sub Menu_Tools_ShowAnalogGauge_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_Tools_ShowAnalogGauge.Click
+        Form2.Show()
     End Sub
 
     Private Sub ToolStripButton_StartMeasure_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton_StartMeasure.Click

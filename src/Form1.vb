@@ -19,6 +19,10 @@ Public Class Form1
     Private PlotPixelsDue As Double
     Private PlotLastY As Integer = -1
 
+    ' The Logs tab: seconds since the last line of the log file and since the last image.
+    Private LogFileSeconds As Integer
+    Private LogImagesSeconds As Integer
+
     ' The values of the last second.
     Friend CPS As Double
     Friend CPM As Double
@@ -33,6 +37,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Load_INI("")
         If cmb_SensorType.SelectedIndex < 0 Then cmb_SensorType.SelectedIndex = 0
+        If cmb_LogImageType.SelectedIndex < 0 Then cmb_LogImageType.SelectedIndex = 0
         SetLanguage(Language)
         ' Mono draws no line of a label that does not fit whole: the value boxes get their font's height.
         For Each l As Label In New Label() {lbl_CPS, lbl_CPM, lbl_uSH, lbl_uRH, lbl_Precision, lbl_Counts, lbl_TotalSeconds}
@@ -120,6 +125,7 @@ Public Class Form1
         If uSh >= txt_AlarmLevel.NumericValue Then
             PlayTone(txt_AlarmFrequency.NumericValue * 100, 200, txt_AlarmVolume.NumericValue)
         End If
+        Logs_AddSecond()
     End Sub
 
     ' The plot scrolls left by Scroll speed pixels a minute. Each new pixel column shows the mean
@@ -172,6 +178,108 @@ Public Class Form1
         TotalCounts = 0
         TotalSeconds = 0
         CountsThisSecond = 0
+    End Sub
+
+    ' Each Repetition seconds a line in the log file; each Repetition minutes the plot image,
+    ' the FTP uploads and the HTTP post.
+    Private Sub Logs_AddSecond()
+        LogFileSeconds += 1
+        If LogFileSeconds >= txt_LogToFileTime.NumericValue Then
+            LogFileSeconds = 0
+            If btn_LogToFile.Checked Then LogToFile()
+        End If
+        LogImagesSeconds += 1
+        If LogImagesSeconds >= txt_LogToImagesTime.NumericValue * 60 Then
+            LogImagesSeconds = 0
+            Dim image As String = ""
+            If btn_LogToImages.Checked Or btn_SendImagesToFtp.Checked Then image = SaveLogImage()
+            If btn_SendImagesToFtp.Checked And image <> "" Then FtpUpload(image)
+            If btn_SendLogFileToFtp.Checked AndAlso File.Exists(LogFileName()) Then FtpUpload(LogFileName())
+            If btn_SendDataToHttp.Checked Then SendDataToHttp()
+        End If
+    End Sub
+
+    Friend Function LogFileName() As String
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Logs", "JalnoTia_Log.txt")
+    End Function
+
+    Private Sub LogToFile()
+        Dim sep As String = txt_FieldSeparator.Text
+        Directory.CreateDirectory(Path.GetDirectoryName(LogFileName()))
+        Dim lines As String = ""
+        If Not File.Exists(LogFileName()) AndAlso chk_ExportWithHeader.Checked Then
+            lines = String.Join(sep, "Date time", "CPS", "CPM", "uS/h", "uR/h", "Total counts", "Total seconds") & vbCrLf
+        End If
+        lines &= String.Join(sep, Now.ToString("yyyy-MM-dd HH:mm:ss"), LogNumber(CPS, "0.00"), LogNumber(CPM, "0"), _
+                             LogNumber(uSh, "0.000"), LogNumber(uRh, "0.0"), LogNumber(TotalCounts, "0"), TotalSeconds.ToString) & vbCrLf
+        File.AppendAllText(LogFileName(), lines)
+    End Sub
+
+    Private Function LogNumber(ByVal v As Double, ByVal format As String) As String
+        Return v.ToString(format, Globalization.CultureInfo.InvariantCulture).Replace(".", txt_DecimalSeparator.Text)
+    End Function
+
+    ' The plot image in the Images folder: one name overwritten, or a new date-time name.
+    Private Function SaveLogImage() As String
+        If pbox_ScrollingScope.Image Is Nothing Then Return ""
+        Dim name As String = "JalnoTia" & If(btn_LogChangeNames.Checked, Now.ToString("_yyyyMMdd_HHmmss"), "")
+        Dim FileName As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images", name & "." & cmb_LogImageType.Text.ToLower)
+        Directory.CreateDirectory(Path.GetDirectoryName(FileName))
+        pbox_ScrollingScope.Image.Save(FileName, ImageFormatOf(FileName))
+        Return FileName
+    End Function
+
+    Private Function ImageFormatOf(ByVal FileName As String) As Imaging.ImageFormat
+        Select Case Path.GetExtension(FileName).ToLower
+            Case ".png"
+                Return Imaging.ImageFormat.Png
+            Case ".gif"
+                Return Imaging.ImageFormat.Gif
+            Case ".bmp"
+                Return Imaging.ImageFormat.Bmp
+            Case Else
+                Return Imaging.ImageFormat.Jpeg
+        End Select
+    End Function
+
+    ' Uploads a file into Form3's FTP folder. A failed upload is dropped: the measurement goes
+    ' on and the next repetition tries again.
+    Private Sub FtpUpload(ByVal FileName As String)
+        Try
+            Dim request As Net.FtpWebRequest = CType(Net.WebRequest.Create(Form3.txt_FtpFolder.Text.TrimEnd("/"c) & "/" & Path.GetFileName(FileName)), Net.FtpWebRequest)
+            request.Method = Net.WebRequestMethods.Ftp.UploadFile
+            request.Credentials = New Net.NetworkCredential(Form3.txt_FtpUserName.Text, Form3.txt_FtpPassword.Text)
+            request.Timeout = 10000
+            Dim data() As Byte = File.ReadAllBytes(FileName)
+            Using s As Stream = request.GetRequestStream()
+                s.Write(data, 0, data.Length)
+            End Using
+            request.GetResponse().Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ' Posts station name, date time, CPM and uS/h as a form to Form3's HTTP url, from the thread
+    ' pool: the window goes on measuring, and Mono's WebClient does not wait on its context.
+    Private Sub SendDataToHttp()
+        Dim form As New Specialized.NameValueCollection
+        form.Add("station", Form3.txt_StationName.Text)
+        form.Add("datetime", Now.ToString("yyyy-MM-dd HH:mm:ss"))
+        form.Add("cpm", CPM.ToString("0", Globalization.CultureInfo.InvariantCulture))
+        form.Add("ush", uSh.ToString("0.000", Globalization.CultureInfo.InvariantCulture))
+        Dim url As String = Form3.txt_HttpUrl.Text
+        Threading.ThreadPool.QueueUserWorkItem(Sub(state)
+                                                   Try
+                                                       Using client As New Net.WebClient
+                                                           client.UploadValues(url, "POST", form)
+                                                       End Using
+                                                   Catch ex As Exception
+                                                   End Try
+                                               End Sub)
+    End Sub
+
+    Private Sub btn_WebSettings_ClickButtonArea(ByVal Sender As Object, ByVal e As EventArgs) Handles btn_WebSettings.ClickButtonArea
+        Form3.Show()
     End Sub
 
 End Class

@@ -4,7 +4,7 @@ Module Module_INI
 
     ' "" means the default file beside the program.
     Private Function IniFile(ByVal FileName As String) As String
-        If FileName = "" Then Return Path.Combine(Application.StartupPath, "JalnoTia_INI.txt")
+        If FileName = "" Then Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "JalnoTia_INI.txt")
         Return FileName
     End Function
 

@@ -5,7 +5,7 @@ Module Module_Languages
     Friend Language As String = "English"
 
     Friend Sub SetLanguage(ByVal NewLanguage As String)
-        Dim FileName As String = Path.Combine(Path.Combine(Application.StartupPath, "Languages"), NewLanguage & ".txt")
+        Dim FileName As String = Path.Combine(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Languages"), NewLanguage & ".txt")
         If Not File.Exists(FileName) Then Return
         Language = NewLanguage
         For Each line As String In File.ReadAllLines(FileName, Text.Encoding.UTF8)

@@ -8,7 +8,7 @@ Module TestForm1
     Public Const SlotOut As Integer = 901
 
     Function StartForm1() As JalnoTia.Form1
-        File.Delete(Path.Combine(Application.StartupPath, "JalnoTia_INI.txt"))
+        File.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "JalnoTia_INI.txt"))
         Dim f As JalnoTia.Form1 = Global.JalnoTia.My.MyProject.Forms.Form1
         f.Show()
         f.Timer1.Stop()

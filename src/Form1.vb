@@ -282,4 +282,133 @@ Public Class Form1
         Form3.Show()
     End Sub
 
+    Private Sub Menu_File_LoadConfiguration_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_File_LoadConfiguration.Click
+        Using d As New OpenFileDialog
+            d.Filter = "Configuration|*.txt|All files|*.*"
+            If d.ShowDialog(Me) <> DialogResult.OK Then Return
+            Load_INI(d.FileName)
+            SetLanguage(Language)
+        End Using
+    End Sub
+
+    Private Sub Menu_File_SaveConfigurationAs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_File_SaveConfigurationAs.Click
+        Using d As New SaveFileDialog
+            d.Filter = "Configuration|*.txt|All files|*.*"
+            If d.ShowDialog(Me) <> DialogResult.OK Then Return
+            Save_INI(d.FileName)
+        End Using
+    End Sub
+
+    Private Sub Menu_File_SaveImage_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_File_SaveImage.Click, ToolStripButton_SaveImage.Click
+        SaveImageAs(False)
+    End Sub
+
+    Private Sub Menu_File_SavePlotImage_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_File_SavePlotImage.Click
+        SaveImageAs(True)
+    End Sub
+
+    Private Sub SaveImageAs(ByVal PlotOnly As Boolean)
+        Using d As New SaveFileDialog
+            d.Filter = "PNG|*.png|JPG|*.jpg|GIF|*.gif|BMP|*.bmp"
+            If d.ShowDialog(Me) <> DialogResult.OK Then Return
+            SaveImage(d.FileName, PlotOnly)
+        End Using
+    End Sub
+
+    ' The whole window, or the plot only, as it is on the screen, in the format of the file's extension.
+    Private Sub SaveImage(ByVal FileName As String, ByVal PlotOnly As Boolean)
+        Dim c As Control = If(PlotOnly, CType(pbox_ScrollingScope, Control), Me)
+        Me.Refresh()
+        Using bmp As New Bitmap(c.Width, c.Height)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.CopyFromScreen(If(PlotOnly, c.PointToScreen(Point.Empty), Me.Location), Point.Empty, c.Size)
+            End Using
+            bmp.Save(FileName, ImageFormatOf(FileName))
+        End Using
+    End Sub
+
+    Private Sub Menu_Tools_SoundDefaults_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_Tools_SoundDefaults.Click
+        DesignerDefaults(GroupBox_Sounds)
+    End Sub
+
+    Private Sub Menu_Tools_AllSensorDefaults_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_Tools_AllSensorDefaults.Click
+        DesignerDefaults(GroupBox_SensorProps)
+    End Sub
+
+    Private Sub Menu_Tools_AllParamsDefaults_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_Tools_AllParamsDefaults.Click
+        DesignerDefaults(TabPage_Options, TabPage_LogFile, GroupBox_Controls)
+        Using designer As New Form3
+            For Each c As Control In designer.Controls
+                If TypeOf c Is TextBox Then Form3.Controls(c.Name).Text = c.Text
+            Next
+        End Using
+    End Sub
+
+    ' The parameters inside the given controls back to the values that the designer gives them,
+    ' read from a new, never shown Form1.
+    Private Sub DesignerDefaults(ByVal ParamArray Groups() As Control)
+        Using designer As New Form1
+            For Each group As Control In Groups
+                For Each c As Control In AllControls(group)
+                    Dim d As Control = designer.Controls.Find(c.Name, True)(0)
+                    If TypeOf c Is CheckBox Then
+                        DirectCast(c, CheckBox).Checked = DirectCast(d, CheckBox).Checked
+                    ElseIf TypeOf c Is CustomControlsLib.MyButton Then
+                        DirectCast(c, CustomControlsLib.MyButton).Checked = DirectCast(d, CustomControlsLib.MyButton).Checked
+                    ElseIf TypeOf c Is ComboBox Then
+                        DirectCast(c, ComboBox).SelectedIndex = Math.Max(0, DirectCast(d, ComboBox).SelectedIndex)
+                    ElseIf TypeOf c Is TextBox Then
+                        c.Text = d.Text
+                    End If
+                Next
+            Next
+        End Using
+    End Sub
+
+    Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) AllControls(c).Concat({c}))
+    End Function
+
+    ' Sensor presets: sensor type, sensitivity (CPS per mR/h, Co-60 or Ra-226 gamma), background (CPS)
+    ' and dead time (uSec), rounded from the makers' public datasheets: LND Inc. for the LND tubes,
+    ' the Soviet datasheets for the SBM-20, STS-5 and SI-29BG; Vishay's BPW34 sheet gives no
+    ' radiation figures, so the PIN diodes have the order of magnitude reported for bare BPW34
+    ' counters. Check them against the sheet of the tube in hand.
+    Private Sub Menu_Defaults_Sensor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles _
+            Menu_Defaults_Sensor_LND7312.Click, Menu_Defaults_Sensor_LND712.Click, Menu_Defaults_Sensor_2xSBM20.Click, _
+            Menu_Defaults_Sensor_SBM20.Click, Menu_Defaults_Sensor_STS5.Click, Menu_Defaults_Sensor_SI29BG.Click, _
+            Menu_Defaults_Sensor_2xBPW34.Click, Menu_Defaults_Sensor_1xBPW34.Click
+        If sender Is Menu_Defaults_Sensor_LND7312 Then
+            SetSensor("Geiger", 25, 0.2, 40)
+        ElseIf sender Is Menu_Defaults_Sensor_LND712 Then
+            SetSensor("Geiger", 18, 0.17, 90)
+        ElseIf sender Is Menu_Defaults_Sensor_2xSBM20 Then
+            SetSensor("Geiger", 58, 1.6, 190)
+        ElseIf sender Is Menu_Defaults_Sensor_SBM20 Then
+            SetSensor("Geiger", 29, 0.8, 190)
+        ElseIf sender Is Menu_Defaults_Sensor_STS5 Then
+            SetSensor("Geiger", 29, 0.8, 190)
+        ElseIf sender Is Menu_Defaults_Sensor_SI29BG Then
+            SetSensor("Geiger", 15, 0.1, 150)
+        ElseIf sender Is Menu_Defaults_Sensor_2xBPW34 Then
+            SetSensor("Counter", 1, 0.02, 0)
+        Else
+            SetSensor("Counter", 0.5, 0.01, 0)
+        End If
+    End Sub
+
+    Private Sub SetSensor(ByVal SensorType As String, ByVal Sensitivity As Double, ByVal Background As Double, ByVal DeadTime As Double)
+        cmb_SensorType.Text = SensorType
+        txt_TubeSens.NumericValue = Sensitivity
+        txt_TubeBkg.NumericValue = Background
+        txt_TubeDeadTime.NumericValue = DeadTime
+    End Sub
+
+    Private Sub Menu_About_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_About.Click
+        MsgBox("JalnoTia " & Application.ProductVersion & vbCrLf & vbCrLf & _
+               "A radiation meter for a Geiger counter board: it reads the pulses from the HAL's input slot, " & _
+               "shows CPS, CPM, uS/h and uR/h, plots them, clicks, raises an alarm and logs the dose rate.", _
+               MsgBoxStyle.Information, "About JalnoTia")
+    End Sub
+
 End Class

@@ -411,4 +411,35 @@ Public Class Form1
                MsgBoxStyle.Information, "About JalnoTia")
     End Sub
 
+    Private Sub Menu_Language_Click(ByVal sender As Object, ByVal e As EventArgs) Handles _
+            Menu_Language_English.Click, Menu_Language_Italian.Click, Menu_Language_Francais.Click, _
+            Menu_Language_Espanol.Click, Menu_Language_Deutsch.Click
+        SetLanguage(DirectCast(sender, ToolStripMenuItem).Name.Substring("Menu_Language_".Length))
+    End Sub
+
+    ' Each Help item opens its own document from the Docs folder beside the program.
+    Private Sub Menu_Help_Click(ByVal sender As Object, ByVal e As EventArgs) Handles _
+            Menu_Help_ProgramHelp.Click, Menu_Help_RadioactiveSamples.Click, Menu_Help_RadiationScales.Click, _
+            Menu_Help_AmbientalRadiation.Click, Menu_Help_Isotopes.Click, Menu_Help_ClinicalEffects.Click, _
+            Menu_Help_GeigerTubes.Click, Menu_Help_GeigerTubesCase.Click, Menu_Help_LND7312_Case.Click, _
+            Menu_Help_Procedures.Click
+        Open(HelpDocument(DirectCast(sender, ToolStripMenuItem)))
+    End Sub
+
+    Friend Function HelpDocument(ByVal item As ToolStripMenuItem) As String
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Docs", item.Name.Substring("Menu_Help_".Length) & ".txt")
+    End Function
+
+    Private Sub Menu_Help_OpenProgramFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_Help_OpenProgramFolder.Click
+        Open(AppDomain.CurrentDomain.BaseDirectory)
+    End Sub
+
+    Private Sub Open(ByVal FileName As String)
+        Try
+            Process.Start(FileName)
+        Catch ex As Exception
+            MsgBox(ex.Message & vbCrLf & FileName, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
 End Class

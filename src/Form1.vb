@@ -24,10 +24,10 @@ Public Class Form1
     Private LogImagesSeconds As Integer
 
     ' The values of the last second.
-    Friend CPS As Double
-    Friend CPM As Double
-    Friend uSh As Double
-    Friend uRh As Double
+    Private CPS As Double
+    Private CPM As Double
+    Private uSh As Double
+    Private uRh As Double
 
     Sub New()
         ' This call is required by the Windows Form Designer.
@@ -336,38 +336,8 @@ Public Class Form1
     End Sub
 
     Private Sub Menu_Tools_AllParamsDefaults_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_Tools_AllParamsDefaults.Click
-        DesignerDefaults(TabPage_Options, TabPage_LogFile, GroupBox_Controls)
-        Using designer As New Form3
-            For Each c As Control In designer.Controls
-                If TypeOf c Is TextBox Then Form3.Controls(c.Name).Text = c.Text
-            Next
-        End Using
+        DesignerDefaults(Me, Form3)
     End Sub
-
-    ' The parameters inside the given controls back to the values that the designer gives them,
-    ' read from a new, never shown Form1.
-    Private Sub DesignerDefaults(ByVal ParamArray Groups() As Control)
-        Using designer As New Form1
-            For Each group As Control In Groups
-                For Each c As Control In AllControls(group)
-                    Dim d As Control = designer.Controls.Find(c.Name, True)(0)
-                    If TypeOf c Is CheckBox Then
-                        DirectCast(c, CheckBox).Checked = DirectCast(d, CheckBox).Checked
-                    ElseIf TypeOf c Is CustomControlsLib.MyButton Then
-                        DirectCast(c, CustomControlsLib.MyButton).Checked = DirectCast(d, CustomControlsLib.MyButton).Checked
-                    ElseIf TypeOf c Is ComboBox Then
-                        DirectCast(c, ComboBox).SelectedIndex = Math.Max(0, DirectCast(d, ComboBox).SelectedIndex)
-                    ElseIf TypeOf c Is TextBox Then
-                        c.Text = d.Text
-                    End If
-                Next
-            Next
-        End Using
-    End Sub
-
-    Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) AllControls(c).Concat({c}))
-    End Function
 
     ' Sensor presets: sensor type, sensitivity (CPS per mR/h, Co-60 or Ra-226 gamma), background (CPS)
     ' and dead time (uSec), rounded from the makers' public datasheets: LND Inc. for the LND tubes,

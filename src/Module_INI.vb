@@ -21,16 +21,30 @@ Module Module_INI
         End With
     End Function
 
+    ' A parameter's state as the file keeps it.
+    Private Function Value(ByVal c As Control) As String
+        If TypeOf c Is CheckBox Then Return DirectCast(c, CheckBox).Checked.ToString
+        If TypeOf c Is CustomControlsLib.MyButton Then Return DirectCast(c, CustomControlsLib.MyButton).Checked.ToString
+        Return c.Text
+    End Function
+
+    ' A combo box without the value selects its first item.
+    Private Sub SetValue(ByVal c As Control, ByVal v As String)
+        If TypeOf c Is CheckBox Then
+            DirectCast(c, CheckBox).Checked = CBool(v)
+        ElseIf TypeOf c Is CustomControlsLib.MyButton Then
+            DirectCast(c, CustomControlsLib.MyButton).Checked = CBool(v)
+        ElseIf TypeOf c Is ComboBox Then
+            DirectCast(c, ComboBox).SelectedIndex = Math.Max(0, DirectCast(c, ComboBox).FindStringExact(v))
+        Else
+            c.Text = v
+        End If
+    End Sub
+
     Friend Sub Save_INI(ByVal FileName As String)
         Dim lines As New List(Of String)
         For Each c As Control In IniControls()
-            If TypeOf c Is CheckBox Then
-                lines.Add(c.Name & "=" & DirectCast(c, CheckBox).Checked.ToString)
-            ElseIf TypeOf c Is CustomControlsLib.MyButton Then
-                lines.Add(c.Name & "=" & DirectCast(c, CustomControlsLib.MyButton).Checked.ToString)
-            Else
-                lines.Add(c.Name & "=" & c.Text)
-            End If
+            lines.Add(c.Name & "=" & Value(c))
         Next
         lines.Add("Run=" & Form1.ToolStripButton_Run.Checked.ToString)
         lines.Add("Language=" & Language)
@@ -49,16 +63,7 @@ Module Module_INI
         Next
         Dim v As String = Nothing
         For Each c As Control In IniControls()
-            If Not values.TryGetValue(c.Name, v) Then Continue For
-            If TypeOf c Is CheckBox Then
-                DirectCast(c, CheckBox).Checked = CBool(v)
-            ElseIf TypeOf c Is CustomControlsLib.MyButton Then
-                DirectCast(c, CustomControlsLib.MyButton).Checked = CBool(v)
-            ElseIf TypeOf c Is ComboBox Then
-                DirectCast(c, ComboBox).SelectedIndex = DirectCast(c, ComboBox).FindStringExact(v)
-            Else
-                c.Text = v
-            End If
+            If values.TryGetValue(c.Name, v) Then SetValue(c, v)
         Next
         If values.TryGetValue("Run", v) Then Form1.ToolStripButton_Run.Checked = CBool(v)
         If values.TryGetValue("Language", v) Then Language = v
@@ -66,6 +71,18 @@ Module Module_INI
             Dim b() As String = v.Split(";"c)
             Form1.Bounds = New Rectangle(CInt(b(0)), CInt(b(1)), CInt(b(2)), CInt(b(3)))
         End If
+    End Sub
+
+    ' The parameters inside the given containers back to the values that the designer gives
+    ' them, read from a new, never shown Form1 and Form3.
+    Friend Sub DesignerDefaults(ByVal ParamArray Containers() As Control)
+        Using designer1 As New Form1, designer3 As New Form3
+            For Each c As Control In IniControls()
+                If Not Containers.Any(Function(g) g.Contains(c)) Then Continue For
+                Dim designer As Form = If(TypeOf c.FindForm() Is Form3, CType(designer3, Form), designer1)
+                SetValue(c, Value(designer.Controls.Find(c.Name, True)(0)))
+            Next
+        End Using
     End Sub
 
 End Module

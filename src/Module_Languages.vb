@@ -31,7 +31,8 @@ Module Module_Languages
             c.Text = NewText
         Next
         If form Is Form3 Then Return
-        For Each item As ToolStripItem In Form1.MenuStrip1.Items.Find(Name, True).Concat(Form1.ToolStrip1.Items.Find(Name, True))
+        Dim MenuItems = Form1.MenuStrip1.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Find(Name, False))
+        For Each item As ToolStripItem In MenuItems.Concat(Form1.MenuStrip1.Items.Find(Name, True)).Concat(Form1.ToolStrip1.Items.Find(Name, True))
             item.Text = NewText
         Next
     End Sub

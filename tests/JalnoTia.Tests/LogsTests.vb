@@ -131,7 +131,7 @@ Public Class LogsTests
         Try
             For i As Integer = 1 To 180
                 Threading.Thread.Sleep(500)
-                line = File.ReadAllLines(HttpFile).LastOrDefault(Function(l) l.Contains(station))
+                If File.Exists(HttpFile) Then line = File.ReadAllLines(HttpFile).LastOrDefault(Function(l) l.Contains(station))
                 If line IsNot Nothing Then Exit For
             Next
         Finally

@@ -7,6 +7,7 @@ Public Class LanguageHelpTests
         Try
             f.Menu_Language_Italian.PerformClick()
             Assert.Equal("Strumenti", f.Menu_Tools.Text)
+            Assert.Equal("Carica configurazione", f.Menu_File_LoadConfiguration.Text)
             Assert.Equal("Volume click", f.Label_ClickVolume.Text)
             Assert.Equal("Registra su file di testo", f.btn_LogToFile.Text)
             Assert.Equal("Nome utente", Form3.Label1.Text)
@@ -17,6 +18,7 @@ Public Class LanguageHelpTests
 
             f.Menu_Language_English.PerformClick()
             Assert.Equal("Tools", f.Menu_Tools.Text)
+            Assert.Equal("Load configuration", f.Menu_File_LoadConfiguration.Text)
             Assert.Equal("Click volume", f.Label_ClickVolume.Text)
             Assert.Equal("Log to text file", f.btn_LogToFile.Text)
             Assert.Equal("User name", Form3.Label1.Text)

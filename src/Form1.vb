@@ -318,7 +318,7 @@ Public Class Form1
     ' The whole window, or the plot only, as it is on the screen, in the format of the file's extension.
     Private Sub SaveImage(ByVal FileName As String, ByVal PlotOnly As Boolean)
         Dim c As Control = If(PlotOnly, CType(pbox_ScrollingScope, Control), Me)
-        Me.Refresh()
+        Application.DoEvents()
         Using bmp As New Bitmap(c.Width, c.Height)
             Using g As Graphics = Graphics.FromImage(bmp)
                 g.CopyFromScreen(If(PlotOnly, c.PointToScreen(Point.Empty), Me.Location), Point.Empty, c.Size)

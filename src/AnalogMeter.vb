@@ -74,7 +74,9 @@ Partial Public Class AnalogMeter
 
     ' The pointer is drawn on every paint over the cached background, so a Value change only needs
     ' Invalidate.
-    DrawLine(Value, g, p1y - 2.0F, New Pen(m_PointerColor, Scaled_PointerWidth), False, 0.08)
+    Using pen As New Pen(m_PointerColor, Scaled_PointerWidth)
+      DrawLine(Value, g, p1y - 2.0F, pen, False, 0.08)
+    End Using
 
     Return
 
@@ -129,6 +131,7 @@ Partial Public Class AnalogMeter
     ' j is 2 and a large tick of 20 becomes 40.
     j = r.Height / 90
 
+    If Not Scaled_Font Is Nothing Then Scaled_Font.Dispose()
     Scaled_Font = New Font(m_ScaleFont.Name, m_ScaleFont.Size * j, m_ScaleFont.Style)
     Scaled_TickLargeSize = m_TickLargeSize * j
     Scaled_TickLargeWidth = m_TickLargeWidth * j
@@ -147,7 +150,7 @@ Partial Public Class AnalogMeter
 
       ' A frequency of 0 disables this tick size. A For loop with Step 0 would never end.
       If m_TickLargeFrequency > 0 Then
-        Dim pen As New Pen(m_ScaleTextColor, Scaled_TickLargeWidth)
+        Using pen As New Pen(m_ScaleTextColor, Scaled_TickLargeWidth)
         ' Ticks are counted from MinValue, so MaxValue only gets a tick when the range is a whole
         ' multiple of the frequency. For 0 to 500 step 100 that gives 0, 100, ... 500.
         For i = m_MinValue To m_MaxValue Step m_TickLargeFrequency
@@ -155,12 +158,13 @@ Partial Public Class AnalogMeter
           DrawLine(i, g, Scaled_TickLargeSize, pen, True, 0)
 
         Next i
+        End Using
 
       End If
 
 
       If m_TickSmallFrequency > 0 Then
-        Dim pen As New Pen(ForeColor, Scaled_TickSmallWidth)
+        Using pen As New Pen(ForeColor, Scaled_TickSmallWidth)
 
         For i = m_MinValue To m_MaxValue Step m_TickSmallFrequency
           If m_TickLargeFrequency > 0 Then
@@ -171,12 +175,13 @@ Partial Public Class AnalogMeter
           DrawLine(i, g, Scaled_TickSmallSize, pen, False, 0)
 
         Next i
+        End Using
 
       End If
 
 
       If m_TickTinyFrequency > 0 Then
-        Dim pen As New Pen(ForeColor, Scaled_TickTinyWidth)
+        Using pen As New Pen(ForeColor, Scaled_TickTinyWidth)
 
         ' Tiny ticks skip the positions already taken by small or large ticks. With the defaults
         ' they fall at 10, 20, 30, 40, 60 and so on.
@@ -190,13 +195,14 @@ Partial Public Class AnalogMeter
           DrawLine(i, g, Scaled_TickTinySize, pen, False, 0)
 
         Next i
+        End Using
 
       End If
     Else
       Dim j2 As Single
       i = m_MinValue
-      ' MinValue must be greater than zero here. Each pass draws one decade, starting at i and
-      ' multiplying by 10, so a zero start never grows and the loop never ends.
+      ' Each pass draws one decade, starting at i and multiplying by 10. A MinValue of zero or
+      ' less never grows toward MaxValue, so the loop stops after its first pass.
       Do
         ' j is reused as the loop counter. Its scale-factor value is no longer needed because
         ' every size was already copied into the Scaled_ fields.
@@ -209,24 +215,27 @@ Partial Public Class AnalogMeter
           ' In each decade the first multiple is a large tick, the fifth is a small tick and the
           ' rest are tiny ticks.
           If j = 1 Then
-            Dim pen As New Pen(m_ScaleTextColor, Scaled_TickLargeWidth)
-            DrawLine(j2, g, Scaled_TickLargeSize, pen, True, 0)
+            Using pen As New Pen(m_ScaleTextColor, Scaled_TickLargeWidth)
+              DrawLine(j2, g, Scaled_TickLargeSize, pen, True, 0)
+            End Using
             ' The loop stops after the large tick of the first decade that starts above half of
             ' MaxValue. For example, with Min 1 and Max 100 the decades 1-9 and 10-90 are drawn,
             ' then 100 ends it.
             If i > m_MaxValue * 0.5 Then Exit Do
 
           ElseIf j = 5 Then
-            Dim pen As New Pen(ForeColor, Scaled_TickSmallWidth)
-            DrawLine(j2, g, Scaled_TickSmallSize, pen, False, 0)
+            Using pen As New Pen(ForeColor, Scaled_TickSmallWidth)
+              DrawLine(j2, g, Scaled_TickSmallSize, pen, False, 0)
+            End Using
           Else
-            Dim pen As New Pen(ForeColor, Scaled_TickTinyWidth)
-            DrawLine(j2, g, Scaled_TickTinySize, pen, False, 0)
+            Using pen As New Pen(ForeColor, Scaled_TickTinyWidth)
+              DrawLine(j2, g, Scaled_TickTinySize, pen, False, 0)
+            End Using
 
           End If
         Next j
         i *= 10
-      Loop
+      Loop While i > 0
     End If
 
     Dim f As SizeF
@@ -237,12 +246,14 @@ Partial Public Class AnalogMeter
       ' of its height.
       f = g.MeasureString(ScaleText, Scaled_Font)
 
+      Using brush As New SolidBrush(m_ScaleTextColor)
       g.DrawString(ScaleText, _
                   Scaled_Font, _
-                     New SolidBrush(m_ScaleTextColor), _
+                     brush, _
                      m_framePadding.Left + (r.Width \ 2) - (f.Width / 2.0F), _
                      m_framePadding.Top + CInt(r.Height * 0.8) - (f.Height / 2.0F) _
                   )
+      End Using
 
     End If
 
@@ -290,7 +301,9 @@ Partial Public Class AnalogMeter
       Dim s As String = value.ToString("G3")
       Dim f As SizeF = g.MeasureString(s, Scaled_Font)
       Dim rText As Single = inner - f.Height * 0.7F
-      g.DrawString(s, Scaled_Font, New SolidBrush(m_ScaleTextColor), cx + dx * rText - f.Width / 2.0F, cy + dy * rText - f.Height / 2.0F)
+      Using brush As New SolidBrush(m_ScaleTextColor)
+        g.DrawString(s, Scaled_Font, brush, cx + dx * rText - f.Width / 2.0F, cy + dy * rText - f.Height / 2.0F)
+      End Using
     End If
 
   End Sub
@@ -299,17 +312,16 @@ Partial Public Class AnalogMeter
 
     If (mScaleLinear = True) Then
 
-      ' The sweep is symmetric, running from TickStartAngle up to 180 minus TickStartAngle. With
-      ' start 20, range 0 to 500 and value 250, the angle is 20 + 140 * 0.5 = 90. MaxValue must
-      ' differ from MinValue.
-      ValueToAngle = m_TickStartAngle + (180 - m_TickStartAngle * 2) * (value - m_MinValue) / (m_MaxValue - m_MinValue)
+      ' The sweep runs from TickStartAngle to TickEndAngle. With start 20, end 160, range 0 to 500
+      ' and value 250, the angle is 20 + 140 * 0.5 = 90. MaxValue must differ from MinValue.
+      ValueToAngle = m_TickStartAngle + (m_TickEndAngle - m_TickStartAngle) * (value - m_MinValue) / (m_MaxValue - m_MinValue)
 
     Else
 
       ' The log of zero or a negative number is undefined, so such values pin the pointer to the
       ' start angle. With range 1 to 100, a value of 10 gives 90.
       If value > 0 Then
-        ValueToAngle = m_TickStartAngle + (180 - m_TickStartAngle * 2) * CSng((Math.Log(value) - Math.Log(m_MinValue)) / (Math.Log(m_MaxValue) - Math.Log(m_MinValue)))
+        ValueToAngle = m_TickStartAngle + (m_TickEndAngle - m_TickStartAngle) * CSng((Math.Log(value) - Math.Log(m_MinValue)) / (Math.Log(m_MaxValue) - Math.Log(m_MinValue)))
       Else
         ValueToAngle = m_TickStartAngle
       End If

@@ -96,4 +96,13 @@ Public Class PlotSoundsGaugeTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ALogarithmicGaugeWithTheDefaultMinimumOfZeroStillPaints()
+        Dim meter As New JalnoTia.AnalogMeter With {.Size = New Size(300, 170), .LinearScale = False}
+        Dim draw As Reflection.MethodInfo = meter.GetType().GetMethod("DrawMeter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Using bmp As New Bitmap(300, 170), g As Graphics = Graphics.FromImage(bmp)
+            Assert.True(Threading.Tasks.Task.Run(Sub() draw.Invoke(meter, New Object() {g})).Wait(10000))
+        End Using
+    End Sub
+
 End Class

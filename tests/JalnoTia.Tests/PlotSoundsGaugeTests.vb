@@ -101,7 +101,10 @@ Public Class PlotSoundsGaugeTests
         Dim meter As New JalnoTia.AnalogMeter With {.Size = New Size(300, 170), .LinearScale = False}
         Dim draw As Reflection.MethodInfo = meter.GetType().GetMethod("DrawMeter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Using bmp As New Bitmap(300, 170), g As Graphics = Graphics.FromImage(bmp)
-            Assert.True(Threading.Tasks.Task.Run(Sub() draw.Invoke(meter, New Object() {g})).Wait(10000))
+            ' A thread of its own: the pool may be busy with sounds.
+            Dim paint As New Threading.Thread(Sub() draw.Invoke(meter, New Object() {g})) With {.IsBackground = True}
+            paint.Start()
+            Assert.True(paint.Join(10000))
         End Using
     End Sub
 
